@@ -68,6 +68,10 @@ Partial Public Class Form1
 
         BuyerMode = False
 
+        ' Sizes match the read loops in ReadOOB, the 256 palette entries and the classes 0 to 112.
+        ReDim Unit(248), Weapon(248), Formation(198), OPalette(255), UClassTable(112), DefaultTable(112)
+        CostAr = New ArrayList : ArtAr = New ArrayList : UVar = New ArrayList
+
         ' Ten entries match the ten unit slots each formation record holds.
         Txt_cost = New TextBox(9) {}
         Txt_type = New TextBox(9) {}
