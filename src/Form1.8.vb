@@ -262,7 +262,7 @@ Partial Public Class Form1
             TabControl1.SelectTab("TabPage1")
         End If
     End Sub
-    Private Sub CB01_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles CB01.SelectionChangeCommitted, CB02.SelectionChangeCommitted, CB03.SelectionChangeCommitted, CB04.SelectionChangeCommitted, CB05.SelectionChangeCommitted, CB06.SelectionChangeCommitted, CB07.SelectionChangeCommitted, CB08.SelectionChangeCommitted, CB09.SelectionChangeCommitted, CB10.SelectionChangeCommitted, CB11.SelectionChangeCommitted, CB12.SelectionChangeCommitted, CB13.SelectionChangeCommitted, CB14.SelectionChangeCommitted
+    Private Sub CB01_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles CB01.SelectionChangeCommitted, CB02.SelectionChangeCommitted, CB03.SelectionChangeCommitted, CB04.SelectionChangeCommitted, CB05.SelectionChangeCommitted, CB06.SelectionChangeCommitted, CB07.SelectionChangeCommitted, CB08.SelectionChangeCommitted, CB09.SelectionChangeCommitted, CB10.SelectionChangeCommitted, CB11.SelectionChangeCommitted, CB12.SelectionChangeCommitted, CB13.SelectionChangeCommitted, CB14.SelectionChangeCommitted, CB15.SelectionChangeCommitted
         Dim tn As TreeNode
         For Each tn In GetAllNodes(TreeView1.Nodes)
             If tn IsNot Nothing Then

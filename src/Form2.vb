@@ -41,6 +41,7 @@ Public Class Form2
         Form1.UVindex = 0
         Form1.UVar.Clear()
         Form1.CostAr.Clear()
+        Form1.ArtAr.Clear()
         Form1._tabPageManager.ChangeTabPageVisible(1, True)
         Form1._tabPageManager.ChangeTabPageVisible(2, True)
         Form1._tabPageManager.ChangeTabPageVisible(3, False)
@@ -563,6 +564,7 @@ Public Class Form2
         End If
         Me.TopMost = False
         Form3.ShowDialog()
+        hq_cost_recalc()
     End Sub
 
     Private Sub CByear_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles CByear.SelectionChangeCommitted

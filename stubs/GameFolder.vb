@@ -20,7 +20,7 @@ Public Module GameFolder
         New Object() {"Rifle Squad 41", 1, 12, 41, 6, 44, 1, 2, 2, 1},
         New Object() {"Assault Squad", 1, 14, 44, 1, 45, 1, 2, 1, 0},
         New Object() {"MG Team", 2, 8, 39, 1, 45, 2, 0, 2, 2},
-        New Object() {"Heavy MG Team", 2, 10, 42, 3, 45, 2, 0, 1, 2},
+        New Object() {"Heavy MG Team", 2, 10, 43, 6, 45, 2, 0, 1, 2},
         New Object() {"Light Tank", 11, 40, 39, 1, 42, 3, 2, 2, 0},
         New Object() {"Medium Tank", 11, 60, 41, 1, 45, 4, 2, 1, 0},
         New Object() {"Heavy Tank", 11, 90, 43, 5, 45, 5, 2, 2, 0},
@@ -43,7 +43,8 @@ Public Module GameFolder
         New Object() {"HQ Early", 55, 20, 39, 1, 42, 1, 0, 1, 0},
         New Object() {"HQ Section", 55, 30, 43, 1, 45, 1, 2, 2, 0},
         New Object() {"HQ Late", 55, 35, 43, 6, 45, 1, 2, 99, 0},
-        New Object() {"Light Mortar 42", 80, 9, 42, 1, 45, 6, 0, 1, 0}}
+        New Object() {"Light Mortar 42", 80, 9, 42, 1, 45, 6, 0, 1, 0},
+        New Object() {"Engineer Squad", 4, 15, 43, 3, 45, 1, 0, 1, 0}}
 
     ' Weapons 1, 2, ...: name, class.
     Private ReadOnly Weapons As Object()() = {
@@ -58,7 +59,7 @@ Public Module GameFolder
     ' formations comes after them.
     Private ReadOnly Formations As Object()() = {
         New Object() {"Rifle Platoon", 3, 1, 0, 39, 1, 45, 1, 3, 4, 1},
-        New Object() {"Rifle Platoon 41", 3, 1, 0, 41, 6, 44, 2, 3, 5, 1},
+        New Object() {"Rifle Plt 41", 3, 1, 0, 41, 6, 44, 2, 3, 5, 1},
         New Object() {"Tank Platoon", 1, 1, 11, 41, 1, 45, 7, 3},
         New Object() {"Light Tank Plt", 1, 1, 0, 39, 1, 42, 6, 4},
         New Object() {"Recon Section", 4, 6, 0, 39, 1, 45, 9, 2},
@@ -75,7 +76,8 @@ Public Module GameFolder
         New Object() {"Tank Company", 1, 2, 11, 41, 1, 45, 1003, 3},
         New Object() {"Inf Battalion", 3, 7, 0, 39, 1, 45, 1015, 2, 1006, 1},
         New Object() {"Late Tank Plt", 1, 1, 0, 44, 1, 45, 8, 3},
-        New Object() {"Assault Platoon", 3, 1, 0, 44, 1, 45, 3, 3}}
+        New Object() {"Assault Platoon", 3, 1, 0, 44, 1, 45, 3, 3},
+        New Object() {"Engineer Plt", 3, 1, 0, 43, 1, 45, 1, 2, 29, 2}}
 
     Sub Main(ByVal args() As String)
         Install(Path.GetFullPath(args(0)))
