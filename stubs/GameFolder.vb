@@ -4,8 +4,8 @@
 '   OOB<ID>        for each nation of TB_Country, in the layout that Form1.ReadOOB reads
 '   PIC\P????.lbm  IFF pictures (FORM/ILBM with 8 planes, FORM/PBM), ByteRun1-compressed
 '   Enc\ENC????.txt, SND\<n>.wav
-'   the registry value "installed to" under HKEY_LOCAL_MACHINE\SOFTWARE\Matrix Games\Steel
-'   Panthers World At War (under Mono in $MONO_REGISTRY_PATH/LocalMachine).
+'   the registry value "installed to" under HKEY_LOCAL_MACHINE\SOFTWARE, where Form1_Load looks
+'   (under Mono in $MONO_REGISTRY_PATH/LocalMachine).
 ' Usage: mono GameFolder.exe <folder>
 Imports Microsoft.Win32
 

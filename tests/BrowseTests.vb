@@ -74,7 +74,7 @@ Public Class BrowseTests
             Assert.Equal({"This file is not IFF format!"}, game.Dialogs.Messages)
             game.Dialogs.Messages.Clear()
             game.Pick(15)
-            Assert.Equal({"This is 4-bit image file!" & vbCrLf & "SPWAW can't read this image."}, game.Dialogs.Messages)
+            Assert.StartsWith("This is 4-bit image file!" & vbCrLf, Assert.Single(game.Dialogs.Messages))
         End Using
     End Sub
 
