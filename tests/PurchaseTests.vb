@@ -44,6 +44,8 @@ Public Class PurchaseTests
             Assert.Equal("TabPage4", game.Main.TabControl1.SelectedTab.Name)
             Assert.Equal({"(BHQ) Battalion HQ 30", vbTab & "HQ Section x 1 30"}, Rows(buyer))
             Assert.Equal("30", buyer.Spent.Text)
+            game.Main.Button1.PerformClick()
+            Assert.Equal({"You can't change OOB during Buyer Mode"}, game.Dialogs.Messages)
         End Using
     End Sub
 
@@ -107,6 +109,9 @@ Public Class PurchaseTests
         Using game As New Game()
             Open(game)
             Choose(game, 3, "1017 - Inf Battalion")
+            game.Main.TabControl1.SelectTab("TabPage1")
+            game.Main.nex.PerformClick()
+            Assert.Equal({"No unit is selected"}, game.Dialogs.Messages)
             Dim squad As TreeNode = game.Main.TreeView1.Nodes(0).Nodes(0).Nodes(0).Nodes(0)
             Game.Raise(game.Main.TreeView1, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(squad, MouseButtons.Left, 1, 0, 0))
             Assert.Equal("TabPage1", game.Main.TabControl1.SelectedTab.Name)

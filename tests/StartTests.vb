@@ -43,9 +43,15 @@ Public Class StartTests
                 Assert.Equal({"The selected directory is not appropriate."}, game.Dialogs.Messages)
                 Assert.Equal("Mr.OOB < No Path >", game.Main.Text)
 
+                ' Set OOB without a folder asks again; Change Directory keeps it when the next is refused.
                 game.Dialogs.Folder = Game.Folder
+                game.Main.Button1.PerformClick()
+                Assert.Equal("You should select an appropriate directory.", game.Dialogs.Messages(1))
+                Assert.Equal("Mr.OOB < " & Game.Folder & " >", game.Main.Text)
+                game.Dialogs.Folder = bare
                 game.Main.ChangeDirectoryToolStripMenuItem1.PerformClick()
                 Assert.Equal("Mr.OOB < " & Game.Folder & " >", game.Main.Text)
+                Assert.Equal(3, game.Dialogs.Messages.Count)
             Finally
                 Registry.LocalMachine.CreateSubKey(GameFolder.GameFolder.KeyPath).SetValue("installed to", Game.Folder)
             End Try
