@@ -21,6 +21,11 @@ Public Class PurchaseTests
         Assert.Equal(formation, game.Main.ListBox1.SelectedItem)
     End Sub
 
+    Private Shared Sub Buy(ByVal game As Game, ByVal category As Integer, ByVal formation As String)
+        Choose(game, category, formation)
+        game.Main.BtnCart.PerformClick()
+    End Sub
+
     Private Shared Function Rows(ByVal buyer As Form2) As String()
         Return buyer.ListBox1.Items.Cast(Of ListProp)().Select(Function(p) p.name & " " & p.cost).ToArray()
     End Function
@@ -150,15 +155,13 @@ Public Class PurchaseTests
     Public Sub CartAddsTheFormationWithItsRowsAndTotals()
         Using game As New Game()
             Dim buyer As Form2 = Open(game)
-            Choose(game, 3, "1017 - Inf Battalion")
-            game.Main.BtnCart.PerformClick()
+            Buy(game, 3, "1017 - Inf Battalion")
             Assert.Equal({"(BHQ) Battalion HQ 30", vbTab & "HQ Section x 1 30", "(Inf) Inf Battalion 76",
                           vbTab & "(Rifle Company x 2) 0", vbTab & vbTab & "(Rifle Platoon x 3) 0",
                           vbTab & vbTab & vbTab & "Rifle Squad x 3 10", vbTab & vbTab & vbTab & "MG Team x 1 8",
                           vbTab & vbTab & "Heavy MG Team x 1 10", vbTab & "(Mortar Section x 1) 0",
                           vbTab & vbTab & "Light Mortar x 2 8", vbTab & vbTab & "Medium Mortar x 1 12"}, Rows(buyer))
-            Choose(game, 2, "1008 - Howitzer Bty")
-            game.Main.BtnCart.PerformClick()
+            Buy(game, 2, "1008 - Howitzer Bty")
             Assert.Equal({"226", "76", "120", "120", "34%", "53%", "53%", "0%"},
                          {buyer.Spent.Text, buyer.Pinf.Text, buyer.Part.Text, buyer.Pindart.Text, buyer.Rinf.Text, buyer.Rart.Text, buyer.Rindart.Text, buyer.Rarm.Text})
             Assert.Empty(game.Dialogs.Messages)
@@ -187,10 +190,8 @@ Public Class PurchaseTests
     Public Sub DoubleClickOnAHeadRowRemovesThatPurchaseFromEveryTotal()
         Using game As New Game()
             Dim buyer As Form2 = Open(game)
-            Choose(game, 3, "1017 - Inf Battalion")
-            game.Main.BtnCart.PerformClick()
-            Choose(game, 2, "1008 - Howitzer Bty")
-            game.Main.BtnCart.PerformClick()
+            Buy(game, 3, "1017 - Inf Battalion")
+            Buy(game, 2, "1008 - Howitzer Bty")
             buyer.ListBox1.SelectedIndex = 2
             Game.Raise(buyer.ListBox1, "OnDoubleClick", EventArgs.Empty)
             Assert.Equal({"(BHQ) Battalion HQ 30", vbTab & "HQ Section x 1 30", "(Art) Howitzer Bty 120", vbTab & "Field Howitzer x 4 30"}, Rows(buyer))
@@ -207,12 +208,10 @@ Public Class PurchaseTests
     Public Sub PurchasesOfAnEarlierPurchaseModeDoNotCountAgain()
         Using game As New Game()
             Open(game)
-            Choose(game, 2, "1008 - Howitzer Bty")
-            game.Main.BtnCart.PerformClick()
+            Buy(game, 2, "1008 - Howitzer Bty")
             game.Buyer.Close()
             Dim buyer As Form2 = Open(game)
-            Choose(game, 3, "1001 - Rifle Platoon")
-            game.Main.BtnCart.PerformClick()
+            Buy(game, 3, "1001 - Rifle Platoon")
             buyer.ListBox1.SelectedIndex = 2
             Game.Raise(buyer.ListBox1, "OnDoubleClick", EventArgs.Empty)
             Assert.Equal({"30", "0"}, {buyer.Spent.Text, buyer.Pindart.Text})
@@ -223,12 +222,9 @@ Public Class PurchaseTests
     Public Sub SaveAsTextWritesSettingsTotalsBreakdownAndOrderOfBattle()
         Using game As New Game()
             Dim buyer As Form2 = Open(game)
-            Choose(game, 2, "1006 - Mortar Section")
-            game.Main.BtnCart.PerformClick()
-            Choose(game, 2, "1008 - Howitzer Bty")
-            game.Main.BtnCart.PerformClick()
-            Choose(game, 4, "1012 - Air Support")
-            game.Main.BtnCart.PerformClick()
+            Buy(game, 2, "1006 - Mortar Section")
+            Buy(game, 2, "1008 - Howitzer Bty")
+            Buy(game, 4, "1012 - Air Support")
             Dim saved As String = Path.Combine(New ApplicationServices.ApplicationBase().Info.DirectoryPath, "MyOOB.txt")
             File.Delete(saved)
             buyer.SaveAsTextToolStripMenuItem.PerformClick()
@@ -248,30 +244,31 @@ Public Class PurchaseTests
     Public Sub SettingsChangeEveryCostAndAreRefusedDuringPurchasing()
         Using game As New Game()
             Dim buyer As Form2 = Open(game)
-            Dim choose3 = Sub(trueTroop As Boolean, historic As Boolean, enhanced As Boolean, rating As String)
-                              game.Dialogs.Answer = Sub(dialog)
-                                                        Dim settings As Form3 = CType(dialog, Form3)
-                                                        If trueTroop Then settings.RB_tton.Checked = True Else settings.RB_ttoff.Checked = True
-                                                        If historic Then settings.RB_hron.Checked = True Else settings.RB_hroff.Checked = True
-                                                        If enhanced Then settings.RB_enhanced.Checked = True Else settings.RB_v8403.Checked = True
-                                                        settings.BaseRating.Text = rating
-                                                    End Sub
-                              buyer.SettingsToolStripMenuItem.PerformClick()
-                          End Sub
+            Dim settle = Sub(trueTroop As Boolean, historic As Boolean, enhanced As Boolean, rating As String)
+                             game.Dialogs.Answer = Sub(dialog)
+                                                       Dim settings As Form3 = CType(dialog, Form3)
+                                                       If trueTroop Then settings.RB_tton.Checked = True Else settings.RB_ttoff.Checked = True
+                                                       If historic Then settings.RB_hron.Checked = True Else settings.RB_hroff.Checked = True
+                                                       If enhanced Then settings.RB_enhanced.Checked = True Else settings.RB_v8403.Checked = True
+                                                       settings.BaseRating.Text = rating
+                                                   End Sub
+                             buyer.SettingsToolStripMenuItem.PerformClick()
+                         End Sub
+            ' The HQ's points, then the cost of a plain formation, one with special 11 and one with special 21.
             Dim costs = Function() String.Join(" ", {buyer.Spent.Text}.Concat(
-                            {"1001 - Rifle Platoon", "1003 - Tank Platoon", "1008 - Howitzer Bty"}.Select(
-                                Function(f)
-                                    Choose(game, If(f.StartsWith("1001"), 3, If(f.StartsWith("1003"), 1, 2)), f)
+                            {Tuple.Create(3, "1001 - Rifle Platoon"), Tuple.Create(1, "1003 - Tank Platoon"), Tuple.Create(2, "1008 - Howitzer Bty")}.Select(
+                                Function(formation)
+                                    Choose(game, formation.Item1, formation.Item2)
                                     Return game.Main.Buy_Cost.Text
                                 End Function)))
 
             Assert.Equal("30 38 180 120", costs())
             ' Germany's 1943 rating is 68 by 8.403 and 73 by Enhanced; special 11 adds 10, 21 takes 10 off.
-            choose3(True, True, False, "70")
+            settle(True, True, False, "70")
             Assert.Equal("30 28 180 84", costs())
-            choose3(True, True, True, "70")
+            settle(True, True, True, "70")
             Assert.Equal("33 38 198 90", costs())
-            choose3(True, False, False, "50")
+            settle(True, False, False, "50")
             Assert.Equal("22 26 135 78", costs())
             Assert.True(game.Settings.RB_hroff.Checked)
 
@@ -289,8 +286,7 @@ Public Class PurchaseTests
             buyer.CByear.SelectedValue = 41
             Game.Raise(buyer.CByear, "OnSelectionChangeCommitted", EventArgs.Empty)
             Assert.Equal("20", buyer.Spent.Text)
-            Choose(game, 3, "1001 - Rifle Platoon")
-            game.Main.BtnCart.PerformClick()
+            Buy(game, 3, "1001 - Rifle Platoon")
             buyer.CByear.SelectedValue = 43
             Game.Raise(buyer.CByear, "OnSelectionChangeCommitted", EventArgs.Empty)
             Assert.Equal({"You can't change Year setting during purchasing"}, game.Dialogs.Messages)
@@ -302,8 +298,7 @@ Public Class PurchaseTests
     Public Sub ClosingPurchaseModeRestoresTheTabsAndClearsTheBuyersState()
         Using game As New Game()
             Open(game)
-            Choose(game, 3, "1017 - Inf Battalion")
-            game.Main.BtnCart.PerformClick()
+            Buy(game, 3, "1017 - Inf Battalion")
             game.Buyer.Close()
             Assert.False(game.Main.BuyerMode)
             Assert.Equal({"TabPage1", "TabPage2", "TabPage3"}, game.Main.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.Name))
