@@ -13,14 +13,14 @@ Partial Public Class Form1
     ''' (&amp;H01000000).
     ''' </summary>
     Function LtoB4(ByVal Value As Integer) As UInt32
-        Return CType(IPAddress.HostToNetworkOrder(Value), UInt32)
+        Return CType(IPAddress.HostToNetworkOrder(Value) And &HFFFFFFFFL, UInt32)
     End Function
 
     ''' <summary>
     ''' 2-byte version of LtoB4, so 1 becomes 256 (&amp;H0100).
     ''' </summary>
     Function LtoB2(ByVal Value As Short) As UInt16
-        Return CType(IPAddress.HostToNetworkOrder(Value), UInt16)
+        Return CType(IPAddress.HostToNetworkOrder(Value) And &HFFFF, UInt16)
     End Function
 
 
@@ -189,12 +189,14 @@ Partial Public Class Form1
                 ' any file.
                 If Instpath = "" Then
                     Me.Text = "Mr.OOB < No Path >"
+                    fBd.Dispose()
                     Return
                 End If
             End If
         Else
             If Instpath = "" Then
                 Me.Text = "Mr.OOB < No Path >"
+                fBd.Dispose()
                 Return
             End If
         End If
@@ -375,7 +377,7 @@ Partial Public Class Form1
             Unit(q).Uicon = BitConverter.ToUInt16(d, q * 2 + 28502)
             Unit(q).Uwater = d(q + 29001)
             ' Any nonzero byte counts as True.
-            Unit(q).Usmoked = (d(q + 29500) <> 0)
+            Unit(q).Usmoked = (d(q + 29501) <> 0)
             Unit(q).Umonth_avail = d(q + 29751)
             Unit(q).Usound = BitConverter.ToUInt16(d, q * 2 + 31502)
             Unit(q).Utxt = BitConverter.ToUInt16(d, q * 2 + 31002)
@@ -534,7 +536,7 @@ Partial Public Class Form1
                         Else
                             ' Otherwise the sub-formation is expanded in place, one more level
                             ' down, because it comes later in index order or was skipped by the
-                            ' first pass.
+                            ' first pass; each of its costs counts once per copy.
                             For z = 0 To 9
                                 'reading the unit data(<1000) in the lower formation 
                                 If Formation(Formation(i).unit_type(q) - 1001).unit_type(z) _
@@ -548,7 +550,8 @@ Partial Public Class Form1
                                     Else
                                         Formation(i).Fcost += CType( _
                                            Unit(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1).Ucost _
-                                           * Formation(Formation(i).unit_type(q) - 1001).unit_count(z), UInt16)
+                                           * Formation(Formation(i).unit_type(q) - 1001).unit_count(z) _
+                                           * Formation(i).unit_count(q), UInt16)
                                     End If
 
                                     'reading the unit data(>1000) in the lower formation 
@@ -563,12 +566,20 @@ Partial Public Class Form1
                                     If Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).Fcost <> 0 Then
                                         Formation(i).Fcost += CType( _
                                             Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).Fcost _
-                                                * Formation(Formation(i).unit_type(q) - 1001).unit_count(z), UInt16)
+                                                * Formation(Formation(i).unit_type(q) - 1001).unit_count(z) _
+                                                * Formation(i).unit_count(q), UInt16)
 
                                     Else
-                                        Formation(i).Fcost += CType( _
-                                        Unit(Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).unit_type(z) - 1).Ucost _
-                                        * Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).unit_count(z), UInt16)
+                                        For y As Integer = 0 To 9
+                                            If Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).unit_type(y) <> 0 And _
+                                               Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).unit_type(y) < 1000 Then
+                                                Formation(i).Fcost += CType( _
+                                                Unit(Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).unit_type(y) - 1).Ucost _
+                                                * Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).unit_count(y) _
+                                                * Formation(Formation(i).unit_type(q) - 1001).unit_count(z) _
+                                                * Formation(i).unit_count(q), UInt16)
+                                            End If
+                                        Next
                                     End If
                                 End If
                             Next 'z

@@ -272,10 +272,10 @@ Partial Public Class Form1
                             Cnode(i).Nodes.Add(GCnode(10 * i + j))
 
 
-                            ' At the third level every nonzero entry is read as a unit.
+                            ' At the third level only units are listed; a formation there is left out.
                             For k As Integer = 0 To 9
 
-                                If Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_type(k) <> 0 Then
+                                If Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_type(k) > 0 And Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_type(k) < 1000 Then
                                     GGCnode(100 * i + 10 * j + k) = New TreeNode()
                                     GGCnode(100 * i + 10 * j + k).Tag = Unit(Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_type(k) - 1).Uno.ToString("000")
                                     GGCnode(100 * i + 10 * j + k).Text = Unit(Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_type(k) - 1).Uno.ToString("000") & " - " & Unit(Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_type(k) - 1).Uname & " x " & Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_count(k)
@@ -478,7 +478,7 @@ Partial Public Class Form1
                             Cnode(i).Nodes.Add(GCnode(10 * i + j))
 
                             For k As Integer = 0 To 9
-                                If Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_type(k) <> 0 Then
+                                If Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_type(k) > 0 And Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_type(k) < 1000 Then
                                     GGCnode(100 * i + 10 * j + k) = New TreeNode()
                                     GGCnode(100 * i + 10 * j + k).Tag = Unit(Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_type(k) - 1).Uno.ToString("000")
                                     GGCnode(100 * i + 10 * j + k).Text = Unit(Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_type(k) - 1).Uname & " x " & Formation(Formation(Formation(fnum).unit_type(i) - 1001).unit_type(j) - 1001).unit_count(k)

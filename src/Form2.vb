@@ -149,31 +149,42 @@ Public Class Form2
 
     Sub hq_cost_recalc()
         Dim ii As Integer
+        Dim hqunit As Integer = -1
         For ii = 0 To 248 '+++++++ This is dangerous. It has to be same as Form1's equipment array volume! +++++++ 
             If Form1.Unit(ii).Uclass = 55 Then
                 If CByear.SelectedValue > Form1.Unit(ii).Uyear_avail And CByear.SelectedValue < Form1.Unit(ii).Uyear_end Then
                     If Form1.Unit(ii).Uno = ListBox1.Items(1).tag Then
+                        hqcost = Form1.Unit(ii).Ucost
                         Exit For
                     Else
                         hqcost = Form1.Unit(ii).Ucost
+                        hqunit = ii
                     End If
                 ElseIf CByear.SelectedValue = Form1.Unit(ii).Uyear_avail Then
                     If CBmonth.SelectedValue >= Form1.Unit(ii).Umonth_avail Then
                         If Form1.Unit(ii).Uno = ListBox1.Items(1).tag Then
+                            hqcost = Form1.Unit(ii).Ucost
                             Exit For
                         Else
                             hqcost = Form1.Unit(ii).Ucost
+                            hqunit = ii
                         End If
                     End If
                 ElseIf CByear.SelectedValue = Form1.Unit(ii).Uyear_end Then
                     If Form1.Unit(ii).Uno = ListBox1.Items(1).tag Then
+                        hqcost = Form1.Unit(ii).Ucost
                         Exit For
                     Else
                         hqcost = Form1.Unit(ii).Ucost
+                        hqunit = ii
                     End If
                 End If
             End If
         Next
+        ' The listed HQ is no longer available: the last one that is takes its place.
+        If ii > 248 And hqunit >= 0 Then
+            ListBox1.Items(1) = New ListProp(Form1.Unit(hqunit).Uno, False, Form1.Unit(hqunit).Ucost, vbTab & Form1.Unit(hqunit).Uname & " x 1")
+        End If
 
         Dim myas As System.Reflection.Assembly = _
             System.Reflection.Assembly.GetExecutingAssembly()
@@ -311,7 +322,7 @@ Public Class Form2
 
 
 
-                If ListBox1.Items(ListBox1.SelectedIndex + 1) IsNot Nothing Then
+                If ListBox1.SelectedIndex + 1 < ListBox1.Items.Count Then
                     Dim mykan As Integer = 0
                     Dim myi As Integer
                     For myi = ListBox1.SelectedIndex + 1 To ListBox1.Items.Count - 1

@@ -56,7 +56,7 @@ Public Module GameFolder
 
     ' Formations 1001, 1002, ...: name, purchase, type, special, first year, first month, last
     ' year, then pairs of slot (unit or formation number) and count. A formation that holds
-    ' formations comes after them.
+    ' formations comes after them, but for Kampfgruppe's, which come later.
     Private ReadOnly Formations As Object()() = {
         New Object() {"Rifle Platoon", 3, 1, 0, 39, 1, 45, 1, 3, 4, 1},
         New Object() {"Rifle Plt 41", 3, 1, 0, 41, 6, 44, 2, 3, 5, 1},
@@ -77,7 +77,11 @@ Public Module GameFolder
         New Object() {"Inf Battalion", 3, 7, 0, 39, 1, 45, 1015, 2, 1006, 1},
         New Object() {"Late Tank Plt", 1, 1, 0, 44, 1, 45, 8, 3},
         New Object() {"Assault Platoon", 3, 1, 0, 44, 1, 45, 3, 3},
-        New Object() {"Engineer Plt", 3, 1, 0, 43, 1, 45, 1, 2, 29, 2}}
+        New Object() {"Engineer Plt", 3, 1, 0, 43, 1, 45, 1, 2, 29, 2},
+        New Object() {"Kampfgruppe", 0, 7, 0, 39, 1, 45, 1022, 2},
+        New Object() {"Battle Group", 0, 2, 0, 39, 1, 45, 1, 3, 1006, 2, 1023, 1},
+        New Object() {"Support Group", 0, 1, 0, 39, 1, 45, 4, 2, 1024, 1},
+        New Object() {"Reserve", 0, 1, 0, 39, 1, 45}}
 
     Sub Main(ByVal args() As String)
         Install(Path.GetFullPath(args(0)))
@@ -162,7 +166,7 @@ Public Module GameFolder
             d(q + 28251) = If(armoured, 20, 1)
             Word(d, q * 2 + 28502, 100 + q)
             d(q + 29001) = q Mod 2
-            d(q + 29500) = If(u(1) = 1, 1, 0)
+            d(q + 29501) = If(u(1) = 1, 1, 0)
             d(q + 29751) = u(4)
             Word(d, q * 2 + 31502, u(9))
             Word(d, q * 2 + 31002, If(q < 9, q + 1, 0))

@@ -42,6 +42,7 @@ Public Class BrowseTests
             Assert.Equal("002", game.Main.Uweapon2.Text)
             Assert.Equal("", game.Main.Uweapon3.Text)
             Assert.Equal("0001", game.Main.Ulbm.Text)
+            Assert.Equal("Y", game.Main.Usmoked.Text)
             Assert.Equal("Made-up notes on the Rifle Squad of the stand-in game.", game.Main.TextBox1.Text)
             ' P0001.lbm, FORM/ILBM: the top left pixel has colour 1 of its palette.
             Assert.Equal(Color.FromArgb(97, 143, 47).ToArgb(), game.Main.bm.GetPixel(0, 0).ToArgb())
@@ -117,6 +118,12 @@ Public Class BrowseTests
             Game.Raise(game.Main.TreeView2, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(squad, MouseButtons.Left, 1, 0, 0))
             Assert.Equal("TabPage1", game.Main.TabControl1.SelectedTab.Name)
             Assert.Equal("Rifle Squad", game.Main.Uname.Text)
+
+            ' Kampfgruppe holds two Battle Groups, which come later in the file and hold 3 Rifle
+            ' Squads, 2 Mortar Sections and a Support Group of 2 MG Teams that comes later still.
+            game.Main.TabControl1.SelectTab("TabPage3")
+            game.Pick(20)
+            Assert.Equal({"1022", "2", "204", "204"}, {game.Main.type01.Text, game.Main.no01.Text, game.Main.cost01.Text, game.Main.cost_total.Text})
             Assert.Empty(game.Dialogs.Messages)
         End Using
     End Sub

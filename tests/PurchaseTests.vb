@@ -285,12 +285,22 @@ Public Class PurchaseTests
             Dim buyer As Form2 = Open(game)
             buyer.CByear.SelectedValue = 41
             Game.Raise(buyer.CByear, "OnSelectionChangeCommitted", EventArgs.Empty)
+            Assert.Equal({"(BHQ) Battalion HQ 20", vbTab & "HQ Early x 1 20"}, Rows(buyer))
             Assert.Equal("20", buyer.Spent.Text)
-            Buy(game, 3, "1001 - Rifle Platoon")
+            ' In June 1943 the last headquarters available, HQ Late, takes the place of HQ Early,
+            ' and a year later it stays, though HQ Section comes before it.
+            buyer.CBmonth.SelectedIndex = 5
             buyer.CByear.SelectedValue = 43
             Game.Raise(buyer.CByear, "OnSelectionChangeCommitted", EventArgs.Empty)
+            Assert.Equal({"(BHQ) Battalion HQ 35", vbTab & "HQ Late x 1 35"}, Rows(buyer))
+            buyer.CByear.SelectedValue = 44
+            Game.Raise(buyer.CByear, "OnSelectionChangeCommitted", EventArgs.Empty)
+            Assert.Equal({"(BHQ) Battalion HQ 35", vbTab & "HQ Late x 1 35"}, Rows(buyer))
+            Buy(game, 3, "1001 - Rifle Platoon")
+            buyer.CByear.SelectedValue = 41
+            Game.Raise(buyer.CByear, "OnSelectionChangeCommitted", EventArgs.Empty)
             Assert.Equal({"You can't change Year setting during purchasing"}, game.Dialogs.Messages)
-            Assert.Equal("58", buyer.Spent.Text)
+            Assert.Equal("73", buyer.Spent.Text)
         End Using
     End Sub
 
