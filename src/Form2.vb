@@ -153,29 +153,26 @@ Public Class Form2
         For ii = 0 To 248 '+++++++ This is dangerous. It has to be same as Form1's equipment array volume! +++++++ 
             If Form1.Unit(ii).Uclass = 55 Then
                 If CByear.SelectedValue > Form1.Unit(ii).Uyear_avail And CByear.SelectedValue < Form1.Unit(ii).Uyear_end Then
+                    hqcost = Form1.Unit(ii).Ucost
                     If Form1.Unit(ii).Uno = ListBox1.Items(1).tag Then
-                        hqcost = Form1.Unit(ii).Ucost
                         Exit For
                     Else
-                        hqcost = Form1.Unit(ii).Ucost
                         hqunit = ii
                     End If
                 ElseIf CByear.SelectedValue = Form1.Unit(ii).Uyear_avail Then
                     If CBmonth.SelectedValue >= Form1.Unit(ii).Umonth_avail Then
+                        hqcost = Form1.Unit(ii).Ucost
                         If Form1.Unit(ii).Uno = ListBox1.Items(1).tag Then
-                            hqcost = Form1.Unit(ii).Ucost
                             Exit For
                         Else
-                            hqcost = Form1.Unit(ii).Ucost
                             hqunit = ii
                         End If
                     End If
                 ElseIf CByear.SelectedValue = Form1.Unit(ii).Uyear_end Then
+                    hqcost = Form1.Unit(ii).Ucost
                     If Form1.Unit(ii).Uno = ListBox1.Items(1).tag Then
-                        hqcost = Form1.Unit(ii).Ucost
                         Exit For
                     Else
-                        hqcost = Form1.Unit(ii).Ucost
                         hqunit = ii
                     End If
                 End If
