@@ -236,7 +236,7 @@ Partial Public Class Form1
 
         ' StackFrame(1) is the method that called this one. Renaming TreeView1_NodeMouseClick
         ' silently turns the list-selection check back on for tree clicks.
-        If Not New System.Diagnostics.StackFrame(1).GetMethod().Name.ToString() = "TreeView1_NodeMouseClick" Then
+        If Not New System.Diagnostics.StackFrame(1).GetMethod().Name = "TreeView1_NodeMouseClick" Then
             Try
                 ' xnum is a Byte, so SelectedIndex -1 (no row selected) cannot be converted and
                 ' throws. The sub then exits before the encyclopedia text is loaded, but the sound
@@ -253,8 +253,7 @@ Partial Public Class Form1
         If File.Exists(ftpath) Then
             Try
                 ' A read failure is swallowed and leaves the previous unit's text in TextBox1.
-                Dim sr As String = File.ReadAllText(ftpath)
-                TextBox1.Text = sr
+                TextBox1.Text = File.ReadAllText(ftpath)
             Catch ex As Exception
             End Try
         Else

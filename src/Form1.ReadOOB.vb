@@ -62,9 +62,7 @@ Partial Public Class Form1
         ' Index 3 is the fourth tab; the indices 0 to 2 used elsewhere assume this tab order.
         _tabPageManager.ChangeTabPageVisible(3, False) 'BuyerModeTP is made invisible for a while
 
-        Dim imgdef As Bitmap
-        imgdef = New Bitmap(Me.GetType, "wall.jpg") 'set a background image
-        Panel5.BackgroundImage = imgdef
+        Panel5.BackgroundImage = New Bitmap(Me.GetType, "wall.jpg") 'set a background image
 
         BuyerMode = False
 
@@ -306,7 +304,7 @@ Partial Public Class Form1
         Dim d() As Byte
         ' Every field below is read from a fixed offset, so the file must be at least 44500 bytes
         ' (the last count byte is 198*10+42519 = 44499), or an IndexOutOfRangeException follows.
-        d = CType(IO.File.ReadAllBytes(targetOob), Byte())
+        d = IO.File.ReadAllBytes(targetOob)
 
         'Obtain UNIT data
         Dim q As Integer = 0
@@ -325,8 +323,6 @@ Partial Public Class Form1
             Unit(q).Uclass = d(q + 13001)
             Unit(q).Uskirt = d(q + 13251)
             Unit(q).Usize = d(q + 13501)
-            Unit(q).Ucrew = d(q + 13751)
-
             Unit(q).Ucrew = d(q + 13751)
             ' Four weapon bytes per unit: unit 1 uses 14004 to 14007.
             Unit(q).Uweapon1 = d(q * 4 + 14004)
@@ -491,8 +487,8 @@ Partial Public Class Form1
                 While q <= 9
 
                     If Formation(i).unit_type(q) <> 0 Then
-                        Formation(i).Fcost += CType(Unit(Formation(i).unit_type(q) - 1).Ucost _
-                                               * Formation(i).unit_count(q), UInt16)
+                        Formation(i).Fcost += Unit(Formation(i).unit_type(q) - 1).Ucost _
+                                               * Formation(i).unit_count(q)
                     End If
                     q = q + 1
                 End While
@@ -521,8 +517,8 @@ Partial Public Class Form1
                     Dim z As Integer
                     If Formation(i).unit_type(q) <> 0 And _
                            Formation(i).unit_type(q) < 1000 Then
-                        Formation(i).Fcost += CType(Unit(Formation(i).unit_type(q) - 1).Ucost _
-                                                * Formation(i).unit_count(q), UInt16)
+                        Formation(i).Fcost += Unit(Formation(i).unit_type(q) - 1).Ucost _
+                                                * Formation(i).unit_count(q)
 
                     ElseIf Formation(i).unit_type(q) <> 0 And _
                            Formation(i).unit_type(q) >= 1000 Then
@@ -530,8 +526,8 @@ Partial Public Class Form1
                         ' Uses the sub-formation's cost if an earlier pass or an earlier index
                         ' already filled it in, times the number of copies.
                         If Formation(Formation(i).unit_type(q) - 1001).Fcost <> 0 Then
-                            Formation(i).Fcost += CType(Formation(Formation(i).unit_type(q) - 1001).Fcost _
-                                                * Formation(i).unit_count(q), UInt16)
+                            Formation(i).Fcost += Formation(Formation(i).unit_type(q) - 1001).Fcost _
+                                                * Formation(i).unit_count(q)
 
                         Else
                             ' Otherwise the sub-formation is expanded in place, one more level
@@ -548,10 +544,10 @@ Partial Public Class Form1
                                         Formation(i).Fcost += Formation(Formation(i).unit_type(q) - 1001).Fcost
 
                                     Else
-                                        Formation(i).Fcost += CType( _
+                                        Formation(i).Fcost += _
                                            Unit(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1).Ucost _
                                            * Formation(Formation(i).unit_type(q) - 1001).unit_count(z) _
-                                           * Formation(i).unit_count(q), UInt16)
+                                           * Formation(i).unit_count(q)
                                     End If
 
                                     'reading the unit data(>1000) in the lower formation 
@@ -564,20 +560,20 @@ Partial Public Class Form1
                                     ' already-computed Fcost or, failing that, its unit slots;
                                     ' nothing is resolved deeper.
                                     If Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).Fcost <> 0 Then
-                                        Formation(i).Fcost += CType( _
+                                        Formation(i).Fcost += _
                                             Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).Fcost _
                                                 * Formation(Formation(i).unit_type(q) - 1001).unit_count(z) _
-                                                * Formation(i).unit_count(q), UInt16)
+                                                * Formation(i).unit_count(q)
 
                                     Else
                                         For y As Integer = 0 To 9
                                             If Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).unit_type(y) <> 0 And _
                                                Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).unit_type(y) < 1000 Then
-                                                Formation(i).Fcost += CType( _
+                                                Formation(i).Fcost += _
                                                 Unit(Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).unit_type(y) - 1).Ucost _
                                                 * Formation(Formation(Formation(i).unit_type(q) - 1001).unit_type(z) - 1001).unit_count(y) _
                                                 * Formation(Formation(i).unit_type(q) - 1001).unit_count(z) _
-                                                * Formation(i).unit_count(q), UInt16)
+                                                * Formation(i).unit_count(q)
                                             End If
                                         Next
                                     End If

@@ -187,7 +187,6 @@ Public Class Form2
             System.Reflection.Assembly.GetExecutingAssembly()
         Dim myDS As New DataSet
         Dim mydrs() As DataRow
-        Dim mytb As DataTable
         Dim kosu As Byte
         Dim myval As String
 
@@ -208,8 +207,7 @@ Public Class Form2
             End If
 
 
-            mytb = myDS.Tables(0)
-            mydrs = mytb.Select("ID = '" & Form1.ComboBox1.SelectedValue & "'")
+            mydrs = myDS.Tables(0).Select("ID = '" & Form1.ComboBox1.SelectedValue & "'")
 
             Form1.BaseExp = mydrs(0)(myval) '基準経験値を得る
             myDS.Clear()
@@ -268,7 +266,7 @@ Public Class Form2
         Dim myhead As Integer
         If ListBox1.SelectedIndex <> 0 And ListBox1.SelectedIndex <> 1 And ListBox1.SelectedIndex <> -1 Then '1はHQであり消せない
             Dim mylist As ListProp = CType(ListBox1.SelectedItem, ListProp)
-            If mylist.name.ToString.Contains(vbTab) Then
+            If mylist.name.Contains(vbTab) Then
                 Exit Sub
             Else
                 cost = 0
@@ -278,7 +276,7 @@ Public Class Form2
                 For ibox = myhead To 2 Step -1
                     ListBox1.SetSelected(ibox, True)
                     Dim mylist2 As ListProp = CType(ListBox1.SelectedItem, ListProp)
-                    If mylist2.name.ToString.Contains(vbTab) Then
+                    If mylist2.name.Contains(vbTab) Then
                     Else
                         cost = cost + 1
                     End If
@@ -323,7 +321,7 @@ Public Class Form2
                     Dim mykan As Integer = 0
                     Dim myi As Integer
                     For myi = ListBox1.SelectedIndex + 1 To ListBox1.Items.Count - 1
-                        If ListBox1.Items(myi).name.ToString.Contains(vbTab) Then
+                        If ListBox1.Items(myi).name.Contains(vbTab) Then
                         Else
                             mykan = myi - 1
                             Exit For
