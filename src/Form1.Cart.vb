@@ -186,7 +186,7 @@ Partial Public Class Form1
         Dim Assembly = System.Reflection.Assembly.GetExecutingAssembly
         Dim DS As New DataSet
         Dim DR As DataRow()
-        Dim AussieBaseExp As Integer
+        Dim RealExp As Integer
         Dim YearCol As String
 
         ' Clamps the year column. 38 reads Y39, 42 reads Y42, and 47 reads Y45.
@@ -223,27 +223,27 @@ Partial Public Class Form1
             ' with special 11 gives 60.
             Select Case CUInt(Buy_Special.Text)
                 Case 11, 12, 10
-                    AussieBaseExp = BaseExp + 10
+                    RealExp = BaseExp + 10
                 Case 20, 21, 22
-                    AussieBaseExp = BaseExp - 10
+                    RealExp = BaseExp - 10
                 Case Else
-                    AussieBaseExp = BaseExp
+                    RealExp = BaseExp
             End Select
             ' Fix truncates. A cost of 37 with a factor of 1.15 gives 42.55, which returns 42.
-            Return Fix(Unit(tagnum - 1).Ucost * cost_keisu(AussieBaseExp))
+            Return Fix(Unit(tagnum - 1).Ucost * cost_keisu(RealExp))
 
         ElseIf Form3.RB_tton.Checked And Form3.RB_hroff.Checked Then
             ' BaseExp is a Byte, so BaseRating must be 0–255.
             BaseExp = CUInt(Form3.BaseRating.Text)
             Select Case CUInt(Buy_Special.Text)
                 Case 11, 12, 10
-                    AussieBaseExp = BaseExp + 10
+                    RealExp = BaseExp + 10
                 Case 20, 21, 22
-                    AussieBaseExp = BaseExp - 10
+                    RealExp = BaseExp - 10
                 Case Else
-                    AussieBaseExp = BaseExp
+                    RealExp = BaseExp
             End Select
-            Return Fix(Unit(tagnum - 1).Ucost * cost_keisu(AussieBaseExp))
+            Return Fix(Unit(tagnum - 1).Ucost * cost_keisu(RealExp))
         End If
     End Function
 

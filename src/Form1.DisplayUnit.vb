@@ -265,7 +265,7 @@ Partial Public Class Form1
     Sub show_lbm()
         Dim bodc() As Byte
         Dim bm As New BitArray(8)
-        Dim reskakod As String
+        Dim ckID As String
         Dim lbmpath As String
         Dim lbm As String
         lbmpath = ""
@@ -298,8 +298,8 @@ Partial Public Class Form1
         ckpt = 12
         erflg = False
         While ckpt <= HEADER.ckSize
-            reskakod = System.Text.Encoding.ASCII.GetString(bodc1, ckpt, 4)
-            Select Case reskakod
+            ckID = System.Text.Encoding.ASCII.GetString(bodc1, ckpt, 4)
+            Select Case ckID
                 Case "BMHD"
                     readBMHD(bodc1)
                 Case "CMAP"
@@ -334,13 +334,13 @@ Partial Public Class Form1
         If BMHD.compression = 1 Then
             Dim bx As Integer = 0
             Dim ax As Integer = 0
-            Dim vae As SByte
+            Dim ctrl As SByte
             For n As Integer = 0 To BODY.sbs.Length - 1 Step 1
                 If n = BODY.sbs.Length - 1 Then
                     Exit For
                 End If
-                vae = BODY.sbs(n)
-                Select Case vae
+                ctrl = BODY.sbs(n)
+                Select Case ctrl
                     Case 0 To 127
                         ' A control byte of 0 to 127 means copy the next control+1 bytes
                         ' literally. Control 2 copies three bytes, and n advances past each one.

@@ -243,17 +243,17 @@ Public Class Form2
         Form1.ListBox1.Items.Clear()
         Form1.ListBox1.BeginUpdate()
 
-        Dim connect As Integer
-        For connect = 0 To 198 '+++++++ This is dangerous. It has to be same as Form1's formation array volume! +++++++
-            If CBpurchase.SelectedValue = Form1.Formation(connect).Fpurchase Then
-                If CByear.SelectedValue > Form1.Formation(connect).Fyear_avail And CByear.SelectedValue < Form1.Formation(connect).Fyear_end Then
-                    Form1.ListBox1.Items.Add(Form1.Formation(connect).Fno.ToString("0000") & " - " & Form1.Formation(connect).Fname)
-                ElseIf CByear.SelectedValue = Form1.Formation(connect).Fyear_avail Then
-                    If CBmonth.SelectedValue >= Form1.Formation(connect).Fmonth_avail Then
-                        Form1.ListBox1.Items.Add(Form1.Formation(connect).Fno.ToString("0000") & " - " & Form1.Formation(connect).Fname)
+        Dim i As Integer
+        For i = 0 To 198 '+++++++ This is dangerous. It has to be same as Form1's formation array volume! +++++++
+            If CBpurchase.SelectedValue = Form1.Formation(i).Fpurchase Then
+                If CByear.SelectedValue > Form1.Formation(i).Fyear_avail And CByear.SelectedValue < Form1.Formation(i).Fyear_end Then
+                    Form1.ListBox1.Items.Add(Form1.Formation(i).Fno.ToString("0000") & " - " & Form1.Formation(i).Fname)
+                ElseIf CByear.SelectedValue = Form1.Formation(i).Fyear_avail Then
+                    If CBmonth.SelectedValue >= Form1.Formation(i).Fmonth_avail Then
+                        Form1.ListBox1.Items.Add(Form1.Formation(i).Fno.ToString("0000") & " - " & Form1.Formation(i).Fname)
                     End If
-                ElseIf CByear.SelectedValue = Form1.Formation(connect).Fyear_end Then
-                    Form1.ListBox1.Items.Add(Form1.Formation(connect).Fno.ToString("0000") & " - " & Form1.Formation(connect).Fname)
+                ElseIf CByear.SelectedValue = Form1.Formation(i).Fyear_end Then
+                    Form1.ListBox1.Items.Add(Form1.Formation(i).Fno.ToString("0000") & " - " & Form1.Formation(i).Fname)
                 End If
             End If
         Next
@@ -347,7 +347,7 @@ Public Class Form2
     End Sub
 
     Private Sub SaveAsTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsTextToolStripMenuItem.Click
-        Dim antiair As UInteger
+        Dim medium As UInteger
         Dim aircraft As UInteger
         Dim bomber As UInteger
         Dim strike As UInteger
@@ -364,7 +364,7 @@ Public Class Form2
         Dim how As UInteger
         Dim oba As UInteger
         Dim spa As UInteger
-        Dim space As String
+        Dim report As String
         Dim hqrate As Object
         Dim mortarratio As Double
         Dim artilleryratio As Double
@@ -375,59 +375,59 @@ Public Class Form2
         Dim i6 As Integer
 
         '$$$$$$$ Headline $$$$$$*************************************************************************************************************************************
-        space = "********** My OOB < " & Form1.ComboBox1.Text & " : " & CBmonth.Text & " " & CByear.Text & " > **********" & vbCrLf & vbCrLf
+        report = "********** My OOB < " & Form1.ComboBox1.Text & " : " & CBmonth.Text & " " & CByear.Text & " > **********" & vbCrLf & vbCrLf
 
         '$$$$$$$ Settings $$$$$$$*************************************************************************************************************************************
-        space += "***** SETTINGS *****" & vbCrLf & vbCrLf
+        report += "***** SETTINGS *****" & vbCrLf & vbCrLf
         If Form3.RB_v8403.Checked = True Then
-            space = space & "Version : 8.403" & vbCrLf
+            report = report & "Version : 8.403" & vbCrLf
         Else
-            space = space & "Version : Enhanced" & vbCrLf
+            report = report & "Version : Enhanced" & vbCrLf
         End If
         If Form3.RB_tton.Checked = True Then
-            space = space & "TrueTroop : ON" & vbCrLf
+            report = report & "TrueTroop : ON" & vbCrLf
         Else
-            space = space & "TrueTroop : OFF" & vbCrLf
+            report = report & "TrueTroop : OFF" & vbCrLf
         End If
         If Form3.RB_hron.Checked = True Then
-            space = space & "HistricRatings : ON" & vbCrLf & vbCrLf
+            report = report & "HistricRatings : ON" & vbCrLf & vbCrLf
         Else
-            space = space & "HistricRatings : OFF (" & Form3.BaseRating.Text & ")" & vbCrLf & vbCrLf
+            report = report & "HistricRatings : OFF (" & Form3.BaseRating.Text & ")" & vbCrLf & vbCrLf
         End If
 
         '$$$$$$$ Overall $$$$$$*************************************************************************************************************************************
 
-        space += "***** Overall *****" & vbCrLf & vbCrLf
+        report += "***** Overall *****" & vbCrLf & vbCrLf
 
-        space = space & "Spent Point : " & String.Format("{0,4:###0}", Spent.Text) & vbCrLf
+        report = report & "Spent Point : " & String.Format("{0,4:###0}", Spent.Text) & vbCrLf
 
-        space = space & "Indirect Artillery : " & String.Format("{0,4:###0}", Pindart.Text) & _
+        report = report & "Indirect Artillery : " & String.Format("{0,4:###0}", Pindart.Text) & _
                 " (" & String.Format("{0,4:##0%}", Rindart.Text) & ")" & vbCrLf & vbCrLf
 
         hqrate = Math.Floor((ListBox1.Items(0).cost / PointSpent * 100 + 0.5)) / 100
 
         'オーバーオール計算
-        space = space & "HQ   : " & String.Format("{0,4:###0}", ListBox1.Items(0).cost) & _
+        report = report & "HQ   : " & String.Format("{0,4:###0}", ListBox1.Items(0).cost) & _
                                 " (" & String.Format("{0,4:##0%}", hqrate) & ")" & vbCrLf
 
-        space = space & "Arm  : " & String.Format("{0,4:###0}", Parm.Text) & _
+        report = report & "Arm  : " & String.Format("{0,4:###0}", Parm.Text) & _
                                 " (" & String.Format("{0,4:##0%}", Rarm.Text) & ")" & vbCrLf
-        space = space & "Art  : " & String.Format("{0,4:###0}", Part.Text) & _
+        report = report & "Art  : " & String.Format("{0,4:###0}", Part.Text) & _
                                 " (" & String.Format("{0,4:##0%}", Rart.Text) & ")" & vbCrLf
-        space = space & "Inf  : " & String.Format("{0,4:###0}", Pinf.Text) & _
+        report = report & "Inf  : " & String.Format("{0,4:###0}", Pinf.Text) & _
                                 " (" & String.Format("{0,4:##0%}", Rinf.Text) & ")" & vbCrLf
-        space = space & "Misc : " & String.Format("{0,4:###0}", Pmisc.Text) & _
+        report = report & "Misc : " & String.Format("{0,4:###0}", Pmisc.Text) & _
                                 " (" & String.Format("{0,4:##0%}", Rmisc.Text) & ")" & vbCrLf & vbCrLf
 
 
-        space += "***** Breakdown of Artillery *****" & vbCrLf & vbCrLf
+        report += "***** Breakdown of Artillery *****" & vbCrLf & vbCrLf
 
         For i4 = 2 To ListBox1.Items.Count - 1
             ListBox1.SetSelected(i4, True)
             Dim mylist As ListProp = CType(ListBox1.SelectedItem, ListProp)
             If mylist.tag.ToString.Length <> 4 And mylist.art = True Then
                 If Form1.Unit(mylist.tag - 1).Uclass = 5 Then
-                    antiair += mylist.cost
+                    medium += mylist.cost
                 ElseIf Form1.Unit(mylist.tag - 1).Uclass = 9 Then
                     how += mylist.cost
                 ElseIf Form1.Unit(mylist.tag - 1).Uclass = 10 Then
@@ -452,54 +452,54 @@ Public Class Form2
             End If
         Next
 
-        mortar = light + heavy + antiair + js
+        mortar = light + heavy + medium + js
         artillery = how + oba + spa
         rocket = obr + rl + rocket_art
 
         If mortar <> 0 Then
             mortarratio = Math.Floor(mortar / CInt(Pindart.Text) * 100 + 0.5) / 100
-            space = space & "< Mortar > " & _
+            report = report & "< Mortar > " & _
                      String.Format("{0,4:###0}", mortar) & _
                     " (" & String.Format("{0,4:##0%}", mortarratio) & ")" & vbCrLf
-            space = space & "Light  : " & String.Format("{0,4:###0}", light) & _
+            report = report & "Light  : " & String.Format("{0,4:###0}", light) & _
                                     " (" & String.Format("{0,4:##0%}", light / mortar) & ")" & vbCrLf
-            space = space & "Medium : " & String.Format("{0,4:###0}", antiair) & _
-                                    " (" & String.Format("{0,4:##0%}", antiair / mortar) & ")" & vbCrLf
-            space = space & "Heavy  : " & String.Format("{0,4:###0}", heavy) & _
+            report = report & "Medium : " & String.Format("{0,4:###0}", medium) & _
+                                    " (" & String.Format("{0,4:##0%}", medium / mortar) & ")" & vbCrLf
+            report = report & "Heavy  : " & String.Format("{0,4:###0}", heavy) & _
                                     " (" & String.Format("{0,4:##0%}", heavy / mortar) & ")" & vbCrLf
-            space = space & "SP     : " & String.Format("{0,4:###0}", js) & _
+            report = report & "SP     : " & String.Format("{0,4:###0}", js) & _
                                     " (" & String.Format("{0,4:##0%}", js / mortar) & ")" & vbCrLf & vbCrLf
         End If
 
         If artillery <> 0 Then
             artilleryratio = Math.Floor(artillery / CInt(Pindart.Text) * 100 + 0.5) / 100
-            space = space & "< Artillery > " & _
+            report = report & "< Artillery > " & _
                     String.Format("{0,4:###0}", artillery) & _
                     " (" & String.Format("{0,4:##0%}", artilleryratio) & ")" & vbCrLf
-            space = space & "How    : " & String.Format("{0,4:###0}", how) & _
+            report = report & "How    : " & String.Format("{0,4:###0}", how) & _
                                     " (" & String.Format("{0,4:##0%}", how / artillery) & ")" & vbCrLf
-            space = space & "OBA    : " & String.Format("{0,4:###0}", oba) & _
+            report = report & "OBA    : " & String.Format("{0,4:###0}", oba) & _
                                     " (" & String.Format("{0,4:##0%}", oba / artillery) & ")" & vbCrLf
-            space = space & "SPA    : " & String.Format("{0,4:###0}", spa) & _
+            report = report & "SPA    : " & String.Format("{0,4:###0}", spa) & _
                                     " (" & String.Format("{0,4:##0%}", spa / artillery) & ")" & vbCrLf & vbCrLf
         End If
 
         If rocket <> 0 Then
             rocketratio = Math.Floor(rocket / CInt(Pindart.Text) * 100 + 0.5) / 100
-            space = space & "< Rocket > " & _
+            report = report & "< Rocket > " & _
                     String.Format("{0,4:###0}", rocket) & _
                     " (" & String.Format("{0,4:##0%}", rocketratio) & ")" & vbCrLf
-            space = space & "RL     : " & String.Format("{0,4:###0}", rl) & _
+            report = report & "RL     : " & String.Format("{0,4:###0}", rl) & _
                                     " (" & String.Format("{0,4:##0%}", rl / rocket) & ")" & vbCrLf
-            space = space & "OBR    : " & String.Format("{0,4:###0}", obr) & _
+            report = report & "OBR    : " & String.Format("{0,4:###0}", obr) & _
                                     " (" & String.Format("{0,4:##0%}", obr / rocket) & ")" & vbCrLf
-            space = space & "SPR    : " & String.Format("{0,4:###0}", rocket_art) & _
+            report = report & "SPR    : " & String.Format("{0,4:###0}", rocket_art) & _
                                     " (" & String.Format("{0,4:##0%}", rocket_art / rocket) & ")" & vbCrLf & vbCrLf
         End If
 
         If navy <> 0 Then
             navyratio = Math.Floor(navy / CInt(Pindart.Text) * 100 + 0.5) / 100
-            space = space & "< Naval > " & _
+            report = report & "< Naval > " & _
                     String.Format("{0,4:###0}", navy) & _
                     " (" & String.Format("{0,4:##0%}", navyratio) & ")" & vbCrLf & vbCrLf
         End If
@@ -520,30 +520,30 @@ Public Class Form2
         aircraft = strike + bomber
 
         If aircraft <> 0 Then
-            space = space & "< Aircraft > " & aircraft & vbCrLf
-            space = space & "Strike : " & String.Format("{0,4:###0}", strike) & _
+            report = report & "< Aircraft > " & aircraft & vbCrLf
+            report = report & "Strike : " & String.Format("{0,4:###0}", strike) & _
                                     " (" & String.Format("{0,4:##0%}", strike / aircraft) & ")" & vbCrLf
-            space = space & "Bomber : " & String.Format("{0,4:###0}", bomber) & _
+            report = report & "Bomber : " & String.Format("{0,4:###0}", bomber) & _
                                     " (" & String.Format("{0,4:##0%}", bomber / aircraft) & ")" & vbCrLf & vbCrLf
 
         End If
 
-        space += "***** Order of Battle *****" & vbCrLf & vbCrLf
+        report += "***** Order of Battle *****" & vbCrLf & vbCrLf
 
         For i6 = 0 To ListBox1.Items.Count - 1
             ListBox1.SetSelected(i6, True)
             Dim mylist As ListProp = CType(ListBox1.SelectedItem, ListProp)
             If mylist.art = True And mylist.tag.ToString.Length = 4 Then
                 If mylist.cost = 0 Then
-                    space = space & mylist.name & vbCrLf
+                    report = report & mylist.name & vbCrLf
                 Else
-                    space &= mylist.name & " (" & CUInt(mylist.cost) & ")**" & vbCrLf
+                    report &= mylist.name & " (" & CUInt(mylist.cost) & ")**" & vbCrLf
                 End If
             Else
                 If mylist.cost = 0 Then
-                    space = space & mylist.name & vbCrLf
+                    report = report & mylist.name & vbCrLf
                 Else
-                    space &= mylist.name & " (" & CUInt(mylist.cost) & ")" & vbCrLf
+                    report &= mylist.name & " (" & CUInt(mylist.cost) & ")" & vbCrLf
                 End If
             End If
         Next
@@ -553,7 +553,7 @@ Public Class Form2
             fileName = System.IO.Path.Combine( _
                 My.Application.Info.DirectoryPath, _
                 "MyOOB.txt")
-            My.Computer.FileSystem.WriteAllText(fileName, space, False)
+            My.Computer.FileSystem.WriteAllText(fileName, report, False)
 
             MessageBox.Show("Completion", "Confirm")
         Catch ex As Exception
