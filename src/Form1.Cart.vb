@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " OOB‚È‚Ç‚Ì‚Ý"
-#Region "èˆ—"
     ''' <summary>
     ''' The cost is checked before any total changes, so PointSpent is above zero when the shares
     ''' are divided below. CostAr and ArtAr get one entry per purchase, at the same index.
@@ -19,7 +17,6 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        'Option‚È‚Ç‚Ì‚Ý–CŽíŽYŒ`‚ª‚Ç‚ê‚¾‚¯l¶‚µ‚½‚©‚ð‹L˜^
         If Formation(CInt(ListBox1.SelectedItem.substring(0, 4)) - 1001).Fpurchase = 1 Then
             ' The first four characters of the selected item are the formation tag, and tag 1001
             ' maps to Formation(0). An Fpurchase outside 1–4 adds to no branch but still counts
@@ -38,7 +35,6 @@ Partial Public Class Form1
         Else
         End If
 
-        'Athough‚Ìˆ—
         AddPointArt = False
         ' Only Fpurchase 2 formations are scanned. One unit with a listed Uclass marks the whole
         ' formation, and Exit For stops at the first match.
@@ -92,7 +88,6 @@ Partial Public Class Form1
         Form2.Rindart.Text = Form2.RatioIndArt & "%"
 
         Dim str As String = ""
-        'Listbox‚É‘g¯‚Ì–¼‘O‚ð“ü—Í
         Form2.ListBox1.DisplayMember = "value"
         Form2.ListBox1.ValueMember = "key"
         ' The label comes from the tree's first root node, not from the list selection used for
@@ -114,7 +109,6 @@ Partial Public Class Form1
             Form2.ListBox1.Items.Add(New ListProp(TreeView1.Nodes(0).Tag, False, CInt(Buy_Cost.Text), str + TreeView1.Nodes(0).Text))
         End If
 
-        'listbox‚ÉTree‚Ì’†Žg‚ð’Ç‰Á
         Dim treeNode As TreeNode
         ' Suspends repainting while many rows are added, and must be paired with EndUpdate.
         Form2.ListBox1.BeginUpdate()
@@ -198,7 +192,6 @@ Partial Public Class Form1
             YearCol = "Y" & Form2.CByear.SelectedValue
         End If
 
-        'ç“ã‰¿
         If Form3.RB_tton.Checked And Form3.RB_hron.Checked Then
 
             If Form3.RB_v8403.Checked Then
@@ -247,7 +240,6 @@ Partial Public Class Form1
         End If
     End Function
 
-    '‘S‚Ä‚ÌƒmƒhŽæ“¾ŠÖ”
     Private Function GetAllNodes(ByVal Nodes As TreeNodeCollection) As ArrayList
         ' Collects nodes depth-first with each parent before its children, so the listed rows
         ' follow the tree order.
@@ -261,8 +253,6 @@ Partial Public Class Form1
         Next
         Return arrRtn
     End Function
-#End Region
-#End Region
 
 
 End Class
